@@ -360,14 +360,16 @@ SizingDone:
 
     Private Sub btb_Reset_Click(sender As Object, e As EventArgs) Handles btb_Reset.Click
 
+        ' Unchecking a pipe type refills cb_NB through its handler, so it is done before the lists
+        ' are cleared.
+        Rb_CS_Pipe.Checked = False
+        Rb_P_Pipe.Checked = False
         cb_L_Thickness.SelectedIndex = -1
         cb_NB.Items.Clear()
         cb_P_Sch.Items.Clear()
         txtL_Info.Clear()
         lbl_WT.Text = ""
         Size_Grid.Rows.Clear()
-        Rb_CS_Pipe.Checked = False
-        Rb_P_Pipe.Checked = False
         Rb_F_Rate.Checked = False
         Rb_Velocity.Checked = False
         lblL_Units.Text = ""

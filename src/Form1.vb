@@ -143,8 +143,8 @@ Public Class Form1
             Lthk = cb_L_Thickness.SelectedItem     'Lining Thickness
 
             ' These are late-bound String fields converted to numbers, all in mm, with the lining
-            ' taken off once. For CS 100 NB at STD.WT: 114.3 - 2*6.02 - 2 = 100.26.
-            pipeID = pipeOD - (2 * WT) - Lthk      'pipeID
+            ' taken off both sides. For CS 100 NB at STD.WT: 114.3 - 2*6.02 - 2*2 = 98.26.
+            pipeID = pipeOD - (2 * WT) - (2 * Lthk)      'pipeID
 
             ' With Exit While this runs at most once and acts as an If on the input mode.
             While Rb_F_Rate.Checked = True     'Calculate FlowRate to Velocity
@@ -152,7 +152,7 @@ Public Class Form1
                 FlowRate = txtL_Info.Text
 
                 ' Dividing m³/h by 3.6 gives l/s, and l/s over an area in mm² times 1000 gives
-                ' m/s. For 100 m³/h in a 100.26 mm bore: 27.78 / 7894.9 * 1000 = 3.52 m/s.
+                ' m/s. For 100 m³/h in a 98.26 mm bore: 27.78 / 7583.0 * 1000 = 3.66 m/s.
                 Velocity = FlowRate / 3.6 / ((pipeID ^ 2 / 4) * 3.14159265) * 1000
 
                 'Divide by 3.6 for m3/h to l/s
@@ -168,7 +168,7 @@ Public Class Form1
             End While
 
             ' Area in mm² times m/s, divided by 1000, gives l/s. In flow mode this returns the
-            ' entered flow in l/s, e.g. 3.52 m/s at 100.26 mm gives 27.78 l/s.
+            ' entered flow in l/s, e.g. 3.66 m/s at 98.26 mm gives 27.78 l/s.
             AirDischarge = 3.14159265 * ((pipeID ^ 2 / 1000) / 4) * Velocity   'Calculate Air Discharge
 
             ' FormatNumber returns text, so from here on AirDischarge is the rounded two-decimal

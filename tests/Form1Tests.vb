@@ -105,7 +105,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub SelectSize_VelocityModeGivesBoreAreaTimesVelocity()
         Using f = Sized("Velocity", "2")
-            Assert.Equal("Air Discharge: 15.79 l/s", f.lbl_ADischarge.Text)
+            Assert.Equal("Air Discharge: 15.17 l/s", f.lbl_ADischarge.Text)
         End Using
     End Sub
 

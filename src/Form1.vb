@@ -133,9 +133,7 @@ Public Class Form1
     End Function
 
     Private Sub Btn_Size_Click(sender As Object, e As EventArgs) Handles Btn_Size.Click
-        Dim Res As Boolean = ChkInputs()
-
-        If Res = False Then
+        If ChkInputs() = False Then
             MsgBox("Check Inputs")
         Else
             Me.Cursor = Cursors.WaitCursor

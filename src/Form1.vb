@@ -191,7 +191,7 @@ Public Class Form1
             ' Row 0 holds the differential pressures and column 0 the valve sizes; every other
             ' cell is the discharge in l/s for that size and pressure. For each size the loop
             ' looks for two adjacent pressure columns, j-1 and j, whose discharges bracket
-            ' AirDischarge, and lists both.
+            ' AirDischarge, and lists columns j and j+1.
             For i = 1 To UBound(Table_AirDcharge)
                 For j = 2 To UBound(Table_AirDcharge, 2)     'Loop Through each row and column of the LookupTable
 

@@ -84,9 +84,6 @@ Public Class Form1Tests
             Assert.Equal("Air Discharge: 27.78 l/s", f.lbl_ADischarge.Text)
             Assert.Equal({"2 | 6.9 | 128", "2 | 10.3 | 156"}, GridRows(f))
         End Using
-        Using f = Pick("CS", "100", "STD.WT", "2", "Flow", "")
-            Assert.False(f.ChkInputs())
-        End Using
     End Sub
 
     <Fact>
@@ -131,6 +128,7 @@ Public Class Form1Tests
         Assert.False(Pick("CS", Nothing, Nothing, "2", "Flow", "100").ChkInputs())
         Assert.False(Pick("CS", "100", Nothing, "2", "Flow", "100").ChkInputs())
         Assert.False(Pick("CS", "100", "STD.WT", Nothing, "Flow", "100").ChkInputs())
+        Assert.False(Pick("CS", "100", "STD.WT", "2", "Flow", "").ChkInputs())
     End Sub
 
 End Class
